@@ -110,6 +110,14 @@ Public Class frmAutoUpdate
 
 #Region "Datei returnen"
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Try
+            Using client As New WebClient()
+                client.Encoding = System.Text.Encoding.UTF8
+                MessageBoxEx.Show(client.DownloadString("http://www.vendor.example/update/changelog.txt"), "Changelog")
+            End Using
+        Catch ex As Exception
+            MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
 #End Region
