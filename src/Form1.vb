@@ -17,7 +17,9 @@ Public Class Form1
         ' Closing the form aborts any shutdown scheduled with -t. This is why the toasts warn that
         ' the program must stay open.
         Shell("shutdown -a")
-        Application.Exit()
+        ' Application.Exit raises FormClosing again; Mono's Exit, unlike .NET's, does not ignore a
+        ' nested call, so only a close that Exit did not start calls it.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
