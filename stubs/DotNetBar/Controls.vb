@@ -186,6 +186,10 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property BackgroundStyle As New ElementStyle
         Public Property TextColor As Color
 
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
         Public Property RatingValue As Integer
             Get
                 Return rating
