@@ -90,9 +90,11 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property StyleMouseDown As New ElementStyle
         Public Property StyleMouseOver As New ElementStyle
 
-        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
-            e.Control.Top += 18
-            MyBase.OnControlAdded(e)
+        Protected Overrides Sub OnCreateControl()
+            For Each c As Control In Controls
+                c.Top += 18
+            Next
+            MyBase.OnCreateControl()
         End Sub
     End Class
 

@@ -6,11 +6,11 @@ Namespace DevComponents.DotNetBar
         Inherits ToolStrip
         Implements ISupportInitialize
         Public Property AntiAlias As Boolean
-        Public Property Stretch As Boolean
         Public Property Style As eDotNetBarStyle
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
+            GripStyle = ToolStripGripStyle.Hidden
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -23,6 +23,10 @@ Namespace DevComponents.DotNetBar
     Public Class BaseItem
         Inherits ToolStripMenuItem
         Public Property BeginGroup As Boolean
+
+        Public Sub New()
+            Padding = New Padding(2, 0, 2, 0)
+        End Sub
 
         Public Property Tooltip As String
             Get
@@ -143,7 +147,7 @@ Namespace DevComponents.DotNetBar
         End Function
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-            RatingValue = Math.Max(1, Math.Min(5, (e.X - 2) \ 16 + 1))
+            RatingValue = Math.Max(1, Math.Min(5, (Owner.PointToClient(Cursor.Position).X - Bounds.X - 2) \ 16 + 1))
             MyBase.OnMouseDown(e)
         End Sub
 
