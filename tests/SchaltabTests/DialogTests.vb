@@ -84,7 +84,8 @@ Public Class DialogTests
             Assert.Equal(FileVersionInfo.GetVersionInfo(GetType(Form1).Assembly.Location).ProductVersion, u.lblOffline.Text)
             Assert.Equal("http://www.updates.example/schalt_ab.exe", u.lblDownloadURL.Text)
             Assert.Equal("1", f.ButtonItem7.NotificationMarkText)
-            u.Close()
+            u.Button3.PerformClick()
+            Assert.False(u.Visible)
         Finally
             File.WriteAllText(Ini, own)
         End Try
