@@ -15,7 +15,7 @@ Public Class Form1Tests
         Assert.False(f.chkAutostart.Checked)
         Assert.False(f.ButtonItem5.Enabled)
         Assert.True(PumpUntil(Function() f.LabelItem1.Text <> "Uhrzeit", 2500))
-        Assert.True(TimeSpan.Parse(f.LabelItem1.Text).Subtract(Now.TimeOfDay).Duration.TotalSeconds < 3)
+        Assert.True(Date.Parse(f.LabelItem1.Text).TimeOfDay.Subtract(Now.TimeOfDay).Duration.TotalSeconds < 3)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(x) TypeOf x Is frmAutoUpdate AndAlso x.Visible)
     End Sub
 
@@ -50,10 +50,10 @@ Public Class Form1Tests
         Dim f = StartForm1()
         f.CheckBoxX7.Checked = True
         f.chkZeit.Checked = True
-        Dim target = CStr(TimeOfDay.AddSeconds(2))
+        Dim target = CStr(TimeOfDay.AddSeconds(3))
         f.MaskedTextBoxAdv1.Text = target
         f.ButtonItem2.PerformClick()
-        Assert.True(PumpUntil(Function() LogLines().Contains("-s"), 5000))
+        Assert.True(PumpUntil(Function() LogLines().Contains("-s"), 6000))
         Assert.Equal("Aktion erfolgt um " & target & " Uhr.", f.LabelX3.Text)
     End Sub
 
