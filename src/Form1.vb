@@ -17,6 +17,9 @@ Public Class Form1
         ' Closing the form aborts any shutdown scheduled with -t. This is why the toasts warn that
         ' the program must stay open.
         Shell("shutdown -a")
+        ' Mono finalizes a still visible tray icon after the X connection is closed, and the process
+        ' then never ends, so the icon is hidden before the program exits.
+        NotifyIcon1.Visible = False
         ' Application.Exit raises FormClosing again; Mono's Exit, unlike .NET's, does not ignore a
         ' nested call, so only a close that Exit did not start calls it.
         If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
