@@ -394,6 +394,19 @@ Namespace DevComponents.Editors
             End Set
         End Property
 
+        ' The text that is read never stands below MinValue, even while it is typed; an empty field
+        ' stays empty.
+        Public Overrides Property Text As String
+            Get
+                Dim typed As Integer
+                If Integer.TryParse(MyBase.Text, typed) AndAlso typed < MinValue Then Return CStr(MinValue)
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Public Property InputHorizontalAlignment As eHorizontalAlignment
             Get
                 Return CType(TextAlign, eHorizontalAlignment)

@@ -43,6 +43,11 @@ Public Class Form1Tests
         ExpectLog("-r -t 120")
         Assert.True(f.CircularProgressItem1.Visible)
         Assert.True(PumpUntil(Function() f.LabelX3.Text = "Aktion erfolgt in 119 Sek.", 2500))
+        f.ButtonItem5.PerformClick()
+        f.CheckBoxX1.Checked = True
+        f.IntegerInput1.Text = "0"
+        f.ButtonItem2.PerformClick()
+        ExpectLog("-r -t 120", "-a", "-s -t 60")
     End Sub
 
     <Fact>
