@@ -195,8 +195,13 @@ Public Class Form1
     End Sub
 
     Private Sub SchaltAbAnzeigenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SchaltAbAnzeigenToolStripMenuItem.Click
-        Me.Visible = True
+        ' Mono reads WindowState from the window manager's last report, so a hidden window still reads
+        ' Minimized and Form1_Resize would hide it again; the events run until Normal is reported.
         Me.WindowState = FormWindowState.Normal
+        Do While Me.WindowState = FormWindowState.Minimized
+            Application.DoEvents()
+        Loop
+        Me.Visible = True
         Me.Show()
     End Sub
 

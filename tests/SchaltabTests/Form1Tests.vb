@@ -129,10 +129,10 @@ Public Class Form1Tests
         f.WindowState = FormWindowState.Minimized
         Assert.True(PumpUntil(Function() Not f.Visible, 3000))
         Assert.Equal("Das Programm wurde hierher minimiert!", f.NotifyIcon1.BalloonTipText)
-        f = StartForm1(resetSettings:=False)
-        f.Hide()
         f.SchaltAbAnzeigenToolStripMenuItem.PerformClick()
+        PumpUntil(Function() False, 500)
         Assert.True(f.Visible)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
         f.SperrenToolStripMenuItem.PerformClick()
         ExpectLog("lock")
         f.RuhezustandToolStripMenuItem.PerformClick()
