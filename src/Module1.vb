@@ -6,9 +6,16 @@ Module Module1
         If My.Computer.Network.IsAvailable = False Then
             Exit Sub
         End If
-        My.Computer.Network.DownloadFile("http://www.vendor.example/update/schaltab.ini", Application.CommonAppDataPath & "schaltab.ini")
+        ' An unreachable update server must not stop the program's start.
+        Try
+            My.Computer.Network.DownloadFile("http://www.vendor.example/update/schaltab.ini", Application.CommonAppDataPath & "schaltab.ini")
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Dim neueVersion As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "schaltab.ini")
-        If neueVersion > (Application.ProductVersion) Then
+        ' Compared as versions, not as text: 1.10 is newer than 1.9, and a closing line break is no change.
+        Dim online As Version = Nothing
+        If Version.TryParse(neueVersion.Trim(), online) AndAlso online > New Version(Application.ProductVersion) Then
             frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & System.Security.SecurityElement.Escape(neueVersion) & "</font></font></b>"
             frmAutoUpdate.Show(Form1)
             Form1.ButtonItem7.NotificationMarkText = "1"
@@ -30,9 +37,15 @@ Module Module1
         If My.Computer.Network.IsAvailable = False Then
             Exit Sub
         End If
-        My.Computer.Network.DownloadFile("http://www.vendor.example/update/schaltab.ini", Application.CommonAppDataPath & "schaltab.ini")
+        Try
+            My.Computer.Network.DownloadFile("http://www.vendor.example/update/schaltab.ini", Application.CommonAppDataPath & "schaltab.ini")
+        Catch ex As Exception
+            DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Dim neueVersion As String = My.Computer.FileSystem.ReadAllText(Application.CommonAppDataPath & "schaltab.ini")
-        If neueVersion > (Application.ProductVersion) Then
+        Dim online As Version = Nothing
+        If Version.TryParse(neueVersion.Trim(), online) AndAlso online > New Version(Application.ProductVersion) Then
             frmAutoUpdate.lblOnline.Text = "<b><font size=""+10""><font color=""#B02B2C"">" & System.Security.SecurityElement.Escape(neueVersion) & "</font></font></b>"
             frmAutoUpdate.Show(Form1)
             Form1.ButtonItem7.NotificationMarkText = "1"

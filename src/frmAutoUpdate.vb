@@ -5,7 +5,7 @@ Imports DevComponents.DotNetBar
 Public Class frmAutoUpdate
     Inherits DevComponents.DotNetBar.OfficeForm
 #Region "Form Events"
-    Public DownloadPfad2 As String = "http://www.updates.example/schalt_ab.exe"
+    Public DownloadPfad2 As String = "https://www.updates.example/schalt_ab.exe"
     Public DownloadDateiZeichen As Integer
     Public LocalFile As String
 
@@ -27,6 +27,11 @@ Public Class frmAutoUpdate
         lblProgress.Visible = False
         Button1.Enabled = True
         Button2.Enabled = True
+        ' A failed download leaves Update starten in place, so no missing or partial file is started.
+        If e.Error IsNot Nothing Then
+            MessageBoxEx.Show(e.Error.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Button1.Visible = False
         ButtonX1.Visible = True
         ButtonX1.Pulse()
@@ -73,7 +78,7 @@ Public Class frmAutoUpdate
         Button1.Enabled = False
 
         Try
-            httpClient.DownloadFileAsync(New Uri(DownloadPfad2), "schaltab_update.exe")
+            httpClient.DownloadFileAsync(New Uri(DownloadPfad2), IO.Path.Combine(Application.StartupPath, "schaltab_update.exe"))
             lblProgress.Visible = True
             ProgressBarX1.Visible = True
         Catch ex As Exception
@@ -90,7 +95,7 @@ Public Class frmAutoUpdate
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         Try
-            Process.Start("schaltab_update.exe")
+            Process.Start(IO.Path.Combine(Application.StartupPath, "schaltab_update.exe"))
             Application.Exit()
         Catch ex As Exception
                 MessageBoxEx.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)

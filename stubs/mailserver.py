@@ -11,8 +11,8 @@ from aiosmtpd.smtp import AuthResult
 
 HERE = os.path.dirname(os.path.abspath(__file__))
 MAIL_DIR = os.path.join(HERE, "mail")
-CERT = os.path.join(HERE, "mail.crt")
-KEY = os.path.join(HERE, "mail.key")
+CERT = os.path.join(HERE, "vendor.crt")
+KEY = os.path.join(HERE, "vendor.key")
 
 
 class SaveToFile:

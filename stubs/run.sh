@@ -1,8 +1,8 @@
 #!/bin/bash
 # Brings up the stand-ins for Windows and the vendor's servers, then runs the given command:
 #   bash stubs/run.sh COMMAND [ARGS...]
-# Each part is set up once, however often this runs. Needs root (ports 80 and 25, /etc/hosts,
-# the certificate store).
+# Each part is set up once, however often this runs. Needs root (ports 80, 443 and 25,
+# /etc/hosts, the certificate store).
 set -e
 
 if [ $# -eq 0 ]; then
@@ -57,7 +57,8 @@ if ! grep -qxF "$HOSTS_LINE" /etc/hosts; then
     echo "$HOSTS_LINE" >> /etc/hosts || fail "cannot add the vendor's host names to /etc/hosts (run as root)"
 fi
 
-# Update server: the built program, served beside update/schaltab.ini and update/changelog.txt.
+# Update server: update/schaltab.ini and update/changelog.txt over HTTP, and the built program,
+# served beside them over HTTPS on port 443 (below).
 EXE="$STUBS/../src/bin/Debug/net48/schalt_ab.exe"
 if [ -f "$EXE" ] && [ "$EXE" -nt "$STUBS/www/schalt_ab.exe" ]; then
     cp "$EXE" "$STUBS/www/schalt_ab.exe"
@@ -67,28 +68,32 @@ if ! port_answers 80; then
         >>"$STUBS/http.log" 2>&1 </dev/null &
 fi
 
-# Mail server: a certificate for mail.vendor.example that Mono trusts.
-if [ ! -f "$STUBS/mail.crt" ] || [ ! -f "$STUBS/mail.key" ]; then
+# Mail and download server: a certificate for mail.vendor.example and www.updates.example that
+# Mono trusts.
+if [ ! -f "$STUBS/vendor.crt" ] || [ ! -f "$STUBS/vendor.key" ]; then
     openssl req -x509 -newkey rsa:2048 -nodes -days 3650 \
-        -keyout "$STUBS/mail.key" -out "$STUBS/mail.crt" \
-        -subj "/CN=mail.vendor.example" -addext "subjectAltName=DNS:mail.vendor.example" \
-        >/dev/null 2>&1 || fail "making the mail server's certificate failed"
+        -keyout "$STUBS/vendor.key" -out "$STUBS/vendor.crt" -subj "/CN=www.updates.example" \
+        -addext "subjectAltName=DNS:mail.vendor.example,DNS:www.updates.example" \
+        >/dev/null 2>&1 || fail "making the servers' certificate failed"
 fi
-TRUSTED=/usr/local/share/ca-certificates/mail.vendor.example.crt
-if ! cmp -s "$STUBS/mail.crt" "$TRUSTED"; then
-    cp "$STUBS/mail.crt" "$TRUSTED" || fail "cannot copy the certificate to $TRUSTED (run as root)"
+TRUSTED=/usr/local/share/ca-certificates/vendor.example.crt
+if ! cmp -s "$STUBS/vendor.crt" "$TRUSTED"; then
+    cp "$STUBS/vendor.crt" "$TRUSTED" || fail "cannot copy the certificate to $TRUSTED (run as root)"
     update-ca-certificates >/dev/null 2>&1 || fail "update-ca-certificates failed"
     cert-sync /etc/ssl/certs/ca-certificates.crt >/dev/null || fail "cert-sync failed"
 fi
 if ! port_answers 25; then
     setsid nohup "$PY" "$STUBS/mailserver.py" >>"$STUBS/mail.log" 2>&1 </dev/null &
 fi
+if ! port_answers 443; then
+    setsid nohup "$PY" "$STUBS/httpsserver.py" >>"$STUBS/http.log" 2>&1 </dev/null &
+fi
 
 for i in $(seq 1 100); do
-    if port_answers 80 && port_answers 25; then
+    if port_answers 80 && port_answers 25 && port_answers 443; then
         break
     fi
-    [ "$i" -lt 100 ] || fail "the servers do not answer on ports 80 and 25; see stubs/http.log and stubs/mail.log"
+    [ "$i" -lt 100 ] || fail "the servers do not answer on ports 80, 443 and 25; see stubs/http.log and stubs/mail.log"
     sleep 0.1
 done
 

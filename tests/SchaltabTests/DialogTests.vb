@@ -82,15 +82,25 @@ Public Class DialogTests
             Assert.True(u.Visible)
             Assert.Contains("9.9.9", u.lblOnline.Text)
             Assert.Equal(FileVersionInfo.GetVersionInfo(GetType(Form1).Assembly.Location).ProductVersion, u.lblOffline.Text)
-            Assert.Equal("http://www.updates.example/schalt_ab.exe", u.lblDownloadURL.Text)
+            Assert.Equal("https://www.updates.example/schalt_ab.exe", u.lblDownloadURL.Text)
             Assert.Equal("1", f.ButtonItem7.NotificationMarkText)
             u.Button3.PerformClick()
             Assert.False(u.Visible)
+            File.WriteAllText(Ini, own & vbLf)
+            Assert.Equal({"Online-Update"}, Dialogs(Sub() f.ButtonItem7.PerformClick()))
         Finally
             File.WriteAllText(Ini, own)
         End Try
         Assert.Equal({"Online-Update"}, Dialogs(Sub() f.NachUpdatesSuchenToolStripMenuItem.PerformClick()))
         Assert.Equal("Online-Update", Forms.frmNoUpdate.Text)
+        Run("pkill", "-f ""http.server 80""")
+        Try
+            f = StartForm1(resetSettings:=False)
+            Assert.True(f.Visible)
+            Assert.Equal({"Fehler"}, Dialogs(Sub() f.ButtonItem7.PerformClick()))
+        Finally
+            Run("bash", Path.Combine(Root, "stubs", "run.sh") & " true")
+        End Try
     End Sub
 
     <Fact>
@@ -98,10 +108,16 @@ Public Class DialogTests
         StartForm1()
         Dim u = Forms.frmAutoUpdate
         u.Show()
-        File.Delete("schaltab_update.exe")
+        Dim url = u.DownloadPfad2
+        u.DownloadPfad2 = url.Replace("schalt_ab.exe", "fehlt.exe")
+        Assert.Equal({"Fehler"}, Dialogs(Sub() u.Button1.PerformClick()))
+        Assert.True(u.Button1.Visible AndAlso u.Button1.Enabled AndAlso Not u.ButtonX1.Visible)
+        u.DownloadPfad2 = url
+        Dim update = Path.Combine(Application.StartupPath, "schaltab_update.exe")
+        File.Delete(update)
         u.Button1.PerformClick()
         Assert.True(PumpUntil(Function() u.ButtonX1.Visible, 20000))
-        Assert.Equal(New FileInfo(Path.Combine(Root, "stubs", "www", "schalt_ab.exe")).Length, New FileInfo("schaltab_update.exe").Length)
+        Assert.Equal(New FileInfo(Path.Combine(Root, "stubs", "www", "schalt_ab.exe")).Length, New FileInfo(update).Length)
         Assert.Equal({"Changelog"}, Dialogs(Sub() u.Button2.PerformClick()))
         u.ButtonX1.PerformClick()
         Dim started = PumpUntil(Function() Run("pgrep", "-f schaltab_update.exe") = 0, 5000)
