@@ -11,12 +11,14 @@ Public Class Form1
     ''' </summary>
     Public Sekunden As Integer = 0
     Public Sekunden2 As Integer = 0
+    ''' <summary>Set by the tray's Herunterfahren and Neustart, which exit on purpose after the action starts.</summary>
+    Private KeinAbbruch As Boolean
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Timer3.Enabled = 0
         ' Closing the form aborts any shutdown scheduled with -t. This is why the toasts warn that
-        ' the program must stay open.
-        Shell("shutdown -a")
+        ' the program must stay open. The tray's Herunterfahren and Neustart keep theirs.
+        If Not KeinAbbruch Then Shell("shutdown -a")
         ' Mono finalizes a still visible tray icon after the X connection is closed, and the process
         ' then never ends, so the icon is hidden before the program exits.
         NotifyIcon1.Visible = False
@@ -229,6 +231,7 @@ Public Class Form1
             If CheckBoxX4.Checked = True Then
                 LockWorkStation()
             End If
+            Timer3.Enabled = 0
         End If
         ' Rewritten on every tick, so the label shows the target time for as long as Timer3 runs.
         LabelX3.Text = "Aktion erfolgt um " & MaskedTextBoxAdv1.Text & " Uhr."
@@ -238,8 +241,8 @@ Public Class Form1
         LabelItem1.Text = TimeOfDay
 
         If chkMinuten.Checked = True Then
-            ' The text is converted implicitly to Integer on the call.
-            Minutentakt(IntegerInput1.Text)
+            ' Value, unlike an emptied Text, always holds a number.
+            Minutentakt(IntegerInput1.Value)
         End If
     End Sub
 
@@ -253,7 +256,7 @@ Public Class Form1
         ' This is the starting value for the Timer4 countdown. It uses the same minutes-times-60
         ' conversion as the shutdown delay, so the label and the OS timer stay in step.
         ' IntegerInput1 has MinValue 1, so the value is at least 60.
-        Sekunden2 = IntegerInput1.Text * 60
+        Sekunden2 = IntegerInput1.Value * 60
         ' shutdown -t expects seconds. For example, 15 minutes becomes "shutdown -s -t 900".
         Minuten = Minuten * 60
         If CheckBoxX1.Checked = True Then
@@ -275,7 +278,7 @@ Public Class Form1
 
         Timer4.Enabled = True
         ToastNotification.CustomGlowColor = Color.Blue
-        ToastNotification.Show(Me, "Die ausgewählte Aktion startet in " & IntegerInput1.Text & " Minuten." & vbNewLine & vbNewLine & "Das Programm darf nicht beendet werden, da der Timer ansonsten nicht funktioniert!", My.Resources.sanduhr, 5000, DevComponents.DotNetBar.eToastGlowColor.Green, DevComponents.DotNetBar.eToastPosition.BottomCenter)
+        ToastNotification.Show(Me, "Die ausgewählte Aktion startet in " & IntegerInput1.Value & " Minuten." & vbNewLine & vbNewLine & "Das Programm darf nicht beendet werden, da der Timer ansonsten nicht funktioniert!", My.Resources.sanduhr, 5000, DevComponents.DotNetBar.eToastGlowColor.Green, DevComponents.DotNetBar.eToastPosition.BottomCenter)
 
     End Sub
 
@@ -487,11 +490,13 @@ Public Class Form1
 
     Private Sub HerunterfahrenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HerunterfahrenToolStripMenuItem.Click
         Shell("shutdown -s")
+        KeinAbbruch = True
         Application.Exit()
     End Sub
 
     Private Sub NeustartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NeustartToolStripMenuItem.Click
         Shell("shutdown -r")
+        KeinAbbruch = True
         Application.Exit()
     End Sub
 
@@ -514,6 +519,7 @@ Public Class Form1
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Sekunden2 = Sekunden2 - 1
         LabelX3.Text = "Aktion erfolgt in " & Sekunden2 & " Sek."
+        If Sekunden2 = 0 Then Timer4.Enabled = 0
     End Sub
 
     ''' <summary>

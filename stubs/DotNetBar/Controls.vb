@@ -385,8 +385,10 @@ Namespace DevComponents.Editors
             End Set
         End Property
 
+        ' Value is the number that the field shows, also when its text was set in code.
         Public Shadows Property Value As Integer
             Get
+                ValidateEditText()
                 Return CInt(MyBase.Value)
             End Get
             Set(value As Integer)
@@ -406,6 +408,11 @@ Namespace DevComponents.Editors
                 MyBase.Text = value
             End Set
         End Property
+
+        ' Nor is an emptied field filled in again from Value when it loses focus.
+        Protected Overrides Sub ValidateEditText()
+            If MyBase.Text <> "" Then MyBase.ValidateEditText()
+        End Sub
 
         Public Property InputHorizontalAlignment As eHorizontalAlignment
             Get

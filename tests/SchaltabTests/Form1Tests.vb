@@ -48,6 +48,12 @@ Public Class Form1Tests
         f.IntegerInput1.Text = "0"
         f.ButtonItem2.PerformClick()
         ExpectLog("-r -t 120", "-a", "-s -t 60")
+        f.ButtonItem5.PerformClick()
+        f.CheckBoxX7.Checked = False
+        f.CheckBoxX7.Checked = True
+        f.chkMinuten.Checked = True
+        f.ButtonItem2.PerformClick()
+        ExpectLog("-r -t 120", "-a", "-s -t 60", "-a", "-s -t 60")
     End Sub
 
     <Fact>
@@ -139,6 +145,10 @@ Public Class Form1Tests
         Assert.True(f.IsDisposed)
         PumpUntil(Function() LogLines().Length >= 3)
         Assert.Equal({"-a", "-h", "lock"}, LogLines().OrderBy(Function(x) x))
+        f = StartForm1()
+        f.NeustartToolStripMenuItem.PerformClick()
+        PumpUntil(Function() False, 1000)
+        Assert.Equal({"-r"}, LogLines())
     End Sub
 
     <Fact>
