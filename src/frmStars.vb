@@ -18,32 +18,34 @@ Public Class frmStars
 
             Dim mymsg As String
 
-            Dim eMail As New MailMessage
+            Using eMail As New MailMessage
 
-            EMailText()
+                EMailText()
 
-            'Objekt MailAddress wird instanziert und als Absender gesetzt
-            eMail.From = New MailAddress("support@vendor.example")
-            'Der Empfänger wird hinzugefügt
-            eMail.To.Add("orders@vendor.example")
+                'Objekt MailAddress wird instanziert und als Absender gesetzt
+                eMail.From = New MailAddress("support@vendor.example")
+                'Der Empfänger wird hinzugefügt
+                eMail.To.Add("orders@vendor.example")
 
-            eMail.Bcc.Add("info@vendor.example")
+                eMail.Bcc.Add("info@vendor.example")
 
-            'Und hier der Betreff
-            eMail.Subject = "Bewertung von Schalt ab V" & (Application.ProductVersion)
-            eMail.IsBodyHtml = True
-            eMail.Body = MailText
+                'Und hier der Betreff
+                eMail.Subject = "Bewertung von Schalt ab V" & (Application.ProductVersion)
+                eMail.IsBodyHtml = True
+                eMail.Body = MailText
 
-            'Für die Übertragung wird nun der SmtpClient instanziert.
-            'Hier natürlich die Adresse. Aber kein
-            'http oder so, sondern der reine Servername.
-            Dim smtp As New System.Net.Mail.SmtpClient("mail.vendor.example")
-            smtp.Port = 25
-            smtp.EnableSsl = True
-            'Es folgen Benutzername und Passwort.
-            smtp.Credentials = New System.Net.NetworkCredential("YOUR_SMTP_USER", "YOUR_SMTP_PASSWORD")
-            'Die fertige Nachricht wird versendet.
-            smtp.Send(eMail)
+                'Für die Übertragung wird nun der SmtpClient instanziert.
+                'Hier natürlich die Adresse. Aber kein
+                'http oder so, sondern der reine Servername.
+                Using smtp As New System.Net.Mail.SmtpClient("mail.vendor.example")
+                    smtp.Port = 25
+                    smtp.EnableSsl = True
+                    'Es folgen Benutzername und Passwort.
+                    smtp.Credentials = New System.Net.NetworkCredential("YOUR_SMTP_USER", "YOUR_SMTP_PASSWORD")
+                    'Die fertige Nachricht wird versendet.
+                    smtp.Send(eMail)
+                End Using
+            End Using
 
 
             mymsg = "Vielen Dank, wir haben Ihre Bewertung erhalten." & vbNewLine & _
