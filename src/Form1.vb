@@ -557,7 +557,7 @@ Public Class Form1
         End Try
     End Function
 
-    Public Function AutostrartAdd(ByVal AppName As String, ByVal AppPath As String)
+    Public Function AutostartAdd(ByVal AppName As String, ByVal AppPath As String)
         Return AutostartAdd(AppName, AppPath, True)
     End Function
 

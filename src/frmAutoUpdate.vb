@@ -9,7 +9,7 @@ Public Class frmAutoUpdate
     Public DownloadDateiZeichen As Integer
     Public LocalFile As String
 
-    Private Sub frmAutoUpdater_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAutoUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         StyleManager1.ManagerStyle = My.Settings.Aussehen
         lblOffline.Text = Application.ProductVersion
         LocalFile = Application.LocalUserAppDataPath
