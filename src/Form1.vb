@@ -15,7 +15,7 @@ Public Class Form1
     Private KeinAbbruch As Boolean
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        Timer3.Enabled = 0
+        Timer3.Enabled = False
         ' Closing the form aborts any shutdown scheduled with -t. This is why the toasts warn that
         ' the program must stay open. The tray's Herunterfahren and Neustart keep theirs.
         If Not KeinAbbruch Then Shell("shutdown -a")
@@ -165,8 +165,8 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
-        Timer3.Enabled = 0
-        Timer4.Enabled = 0
+        Timer3.Enabled = False
+        Timer4.Enabled = False
         ' Aborting cancels a shutdown, restart or hibernate scheduled with -t. A lock that already
         ' happened is not undone.
         Shell("shutdown -a")
@@ -208,7 +208,7 @@ Public Class Form1
     End Sub
 
     Private Sub ProgrammbeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProgrammbeendenToolStripMenuItem.Click
-        Timer3.Enabled = 0
+        Timer3.Enabled = False
         Shell("shutdown -a")
         Application.Exit()
     End Sub
@@ -231,7 +231,7 @@ Public Class Form1
             If CheckBoxX4.Checked = True Then
                 LockWorkStation()
             End If
-            Timer3.Enabled = 0
+            Timer3.Enabled = False
         End If
         ' Rewritten on every tick, so the label shows the target time for as long as Timer3 runs.
         LabelX3.Text = "Aktion erfolgt um " & MaskedTextBoxAdv1.Text & " Uhr."
@@ -519,7 +519,7 @@ Public Class Form1
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Sekunden2 = Sekunden2 - 1
         LabelX3.Text = "Aktion erfolgt in " & Sekunden2 & " Sek."
-        If Sekunden2 = 0 Then Timer4.Enabled = 0
+        If Sekunden2 = 0 Then Timer4.Enabled = False
     End Sub
 
     ''' <summary>
