@@ -12,8 +12,8 @@ Public Class frmStars
         Try
 
             DevComponents.DotNetBar.MessageBoxEx.EnableGlass = False
-            Form1.RatingItem1.RatingValue = (RatingStar1.RatingValue)
-            My.Settings.Sterne = CInt(RatingStar1.RatingValue)
+            Form1.RatingItem1.RatingValue = RatingStar1.RatingValue
+            My.Settings.Sterne = RatingStar1.RatingValue
             My.Settings.Save()
 
             Dim mymsg As String
@@ -30,7 +30,7 @@ Public Class frmStars
                 eMail.Bcc.Add("info@vendor.example")
 
                 'Und hier der Betreff
-                eMail.Subject = "Bewertung von Schalt ab V" & (Application.ProductVersion)
+                eMail.Subject = "Bewertung von Schalt ab V" & Application.ProductVersion
                 eMail.IsBodyHtml = True
                 eMail.Body = MailText
 
